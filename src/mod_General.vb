@@ -15,12 +15,14 @@ Module mod_General
 
         ' The control name is used as a prefix, so "btn" and "Text" give the property "btnText".
         Dim PropName As String = ControlName & Prop.Name
-        Dim PropType As String = Prop.PropertyType.FullName
+        Dim PropType As String = Prop.PropertyType.ToString
 
 
         ' Converts reflection type names to VB syntax, so "System.Int32[]" becomes
-        ' "System.Int32()" and a nested "Outer+Inner" becomes "Outer.Inner".
+        ' "System.Int32()", a generic "List`1[System.Int32]" becomes "List(Of System.Int32)"
+        ' and a nested "Outer+Inner" becomes "Outer.Inner".
         PropType = PropType.Replace("[]", "()")
+        PropType = Text.RegularExpressions.Regex.Replace(PropType, "`\d+\[", "(Of ").Replace("["c, "("c).Replace("]"c, ")"c)
         PropType = PropType.Replace("+"c, "."c)
         Dim Params() As String = (From prm In p Select If(prm.IsOut, "ByRef", "Byval") & " " & prm.Name & " As " & prm.ParameterType.ToString).ToArray
         Dim ParamListStr As String = " ( " & String.Join(" , ", Params) & " )"

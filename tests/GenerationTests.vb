@@ -29,4 +29,14 @@ Public Class GenerationTests
                      vbCrLf & "End Property" & Environment.NewLine, Code)
     End Sub
 
+    <Fact>
+    Public Sub GenericPropertyTypes_WrittenInVbSyntax()
+        Dim Code As String = GeneratePropertiesDeclarations(GetType(ComponentModel.BindingList(Of )), "lst", {"Item"})
+        Assert.StartsWith("Public Property lstItem ( Byval index As System.Int32 ) As T" & Environment.NewLine, Code)
+        Assert.Contains(vbTab & "Set ( Value As T )", Code)
+
+        Code = GeneratePropertiesDeclarations(GetType(Net.Sockets.SocketAsyncEventArgs), "args", {"BufferList"})
+        Assert.StartsWith("Public Property argsBufferList (  ) As System.Collections.Generic.IList(Of System.ArraySegment(Of System.Byte))" & Environment.NewLine, Code)
+    End Sub
+
 End Class
