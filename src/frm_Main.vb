@@ -30,7 +30,7 @@ Public Class frm_Main
     ''' reloads the list for the new mode.
     ''' </summary>
     Private Sub Rad_GenEvents_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Rad_GenEvents.CheckedChanged
-        PopulatePropertiesEvnetsList()
+        PopulatePropertiesEventsList()
 
     End Sub
     Private Sub ToolStripButton_About_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton_About.Click
@@ -77,12 +77,12 @@ Public Class frm_Main
     Private Sub trv_Classes_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles trv_Classes.KeyUp
         ' Only Enter loads the members; moving the selection with the arrow keys does not.
         If (e.KeyCode = System.Windows.Forms.Keys.Enter) Then
-            PopulatePropertiesEvnetsList()
+            PopulatePropertiesEventsList()
         End If
 
     End Sub
     Private Sub trv_Classes_NodeMouseDoubleClick(ByVal sender As Object, ByVal e As TreeNodeMouseClickEventArgs) Handles trv_Classes.NodeMouseDoubleClick
-        PopulatePropertiesEvnetsList()
+        PopulatePropertiesEventsList()
 
     End Sub
     Private Sub PopulateTree()
@@ -106,7 +106,7 @@ Public Class frm_Main
                             Select AssT
 
 
-                ' Image 1 is ClassImg.bmp. The Type goes in Tag so PopulatePropertiesEvnetsList
+                ' Image 1 is ClassImg.bmp. The Type goes in Tag so PopulatePropertiesEventsList
                 ' can read it back; assembly nodes have no Tag.
                 ParentNode.Nodes.Add(SubClass.Name, SubClass.Name, 1, 1).Tag = SubClass
             Next
@@ -127,7 +127,7 @@ Public Class frm_Main
     '  it also checks the Node in the treeView that is seleced for a Type
     '  if it found one, it stores the Type object in chkLst_EventsNames.Tag property (or shows an error message)
     '  then fills the Checklistbox with the EventNames/Properties 
-    Sub PopulatePropertiesEvnetsList()
+    Sub PopulatePropertiesEventsList()
         If (trv_Classes.SelectedNode Is Nothing) Then Return
         ' An assembly node has no Tag, so this gives Nothing and the message below is shown.
         Dim Class_ As Type = CType(trv_Classes.SelectedNode.Tag, Type)
