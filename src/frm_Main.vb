@@ -14,7 +14,7 @@ Public Class frm_Main
 
     End Sub
 
-    Private Sub lbl_EventsNames_lbl_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles lbl_EventsPropertiesNames_lbl.TextChanged
+    Private Sub lbl_EventsPropertiesNames_lbl_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles lbl_EventsPropertiesNames_lbl.TextChanged
         '================================================================================================================================'
         ToolTip.SetToolTip(lbl_EventsPropertiesNames_lbl, lbl_EventsPropertiesNames_lbl.Text)
         '================================================================================================================================'
