@@ -5,7 +5,7 @@ Module mod_General
 
 #Region "PrivateFunctions"
 
-    Private Function GetPropertyDeclaretion(ByVal Prop As PropertyInfo, ByVal ControlName As String) As String
+    Private Function GetPropertyDeclaration(ByVal Prop As PropertyInfo, ByVal ControlName As String) As String
 
         Dim PropSet As MethodInfo = Prop.GetGetMethod()
 
@@ -54,7 +54,7 @@ Module mod_General
     End Function
 
 
-    Private Function GetEventDeclaretion(ByVal eve As EventInfo, ByVal ControlName As String) As String
+    Private Function GetEventDeclaration(ByVal eve As EventInfo, ByVal ControlName As String) As String
 
         Dim HandlerType As Type = eve.EventHandlerType
 
@@ -97,7 +97,7 @@ Module mod_General
         ' Names missing from the type are skipped silently, and output follows the order of
         ' GetEvents, not the order of EventsNames.
         For Each eve As EventInfo In From Ev As EventInfo In ContolType.GetEvents Where EventsNames.Contains(Ev.Name) Select Ev
-            sb.AppendLine(GetEventDeclaretion(eve, ContolName))
+            sb.AppendLine(GetEventDeclaration(eve, ContolName))
         Next
         Return sb.ToString
     End Function
@@ -105,7 +105,7 @@ Module mod_General
     Public Function GeneratePropertiesDeclarations(ByVal ContolType As Type, ByVal ContolName As String, ByVal PropertiesName As IEnumerable(Of String)) As String
         Dim sb As New StringBuilder("")
         For Each Prop As PropertyInfo In From Pr As PropertyInfo In ContolType.GetProperties Where PropertiesName.Contains(Pr.Name) Select Pr
-            sb.AppendLine(GetPropertyDeclaretion(Prop, ContolName))
+            sb.AppendLine(GetPropertyDeclaration(Prop, ContolName))
         Next
         Return sb.ToString
     End Function
