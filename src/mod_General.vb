@@ -92,20 +92,20 @@ Module mod_General
 
 #Region "PublicFunctions"
 
-    Public Function GenerateEventsDeclarations(ByVal ContolType As Type, ByVal ContolName As String, ByVal EventsNames As IEnumerable(Of String)) As String
+    Public Function GenerateEventsDeclarations(ByVal ControlType As Type, ByVal ControlName As String, ByVal EventsNames As IEnumerable(Of String)) As String
         Dim sb As New StringBuilder("")
         ' Names missing from the type are skipped silently, and output follows the order of
         ' GetEvents, not the order of EventsNames.
-        For Each eve As EventInfo In From Ev As EventInfo In ContolType.GetEvents Where EventsNames.Contains(Ev.Name) Select Ev
-            sb.AppendLine(GetEventDeclaration(eve, ContolName))
+        For Each eve As EventInfo In From Ev As EventInfo In ControlType.GetEvents Where EventsNames.Contains(Ev.Name) Select Ev
+            sb.AppendLine(GetEventDeclaration(eve, ControlName))
         Next
         Return sb.ToString
     End Function
 
-    Public Function GeneratePropertiesDeclarations(ByVal ContolType As Type, ByVal ContolName As String, ByVal PropertiesName As IEnumerable(Of String)) As String
+    Public Function GeneratePropertiesDeclarations(ByVal ControlType As Type, ByVal ControlName As String, ByVal PropertiesName As IEnumerable(Of String)) As String
         Dim sb As New StringBuilder("")
-        For Each Prop As PropertyInfo In From Pr As PropertyInfo In ContolType.GetProperties Where PropertiesName.Contains(Pr.Name) Select Pr
-            sb.AppendLine(GetPropertyDeclaration(Prop, ContolName))
+        For Each Prop As PropertyInfo In From Pr As PropertyInfo In ControlType.GetProperties Where PropertiesName.Contains(Pr.Name) Select Pr
+            sb.AppendLine(GetPropertyDeclaration(Prop, ControlName))
         Next
         Return sb.ToString
     End Function
