@@ -7,11 +7,11 @@ Module mod_General
 
     Private Function GetPropertyDeclaration(ByVal Prop As PropertyInfo, ByVal ControlName As String) As String
 
-        Dim PropSet As MethodInfo = Prop.GetGetMethod()
+        Dim PropGet As MethodInfo = Prop.GetGetMethod()
 
         ' Without a public getter, the parameters come from the index parameters. A non-indexed
         ' property gets an empty list, written as " (  )".
-        Dim p() As ParameterInfo = If(PropSet Is Nothing, Prop.GetIndexParameters(), PropSet.GetParameters())
+        Dim p() As ParameterInfo = If(PropGet Is Nothing, Prop.GetIndexParameters(), PropGet.GetParameters())
 
         ' The control name is used as a prefix, so "btn" and "Text" give the property "btnText".
         Dim PropName As String = ControlName & Prop.Name
