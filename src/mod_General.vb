@@ -65,25 +65,25 @@ Module mod_General
 
         Dim ParamListStr As String
         Dim ParamList() As String
-        Dim ParamListCall As String
+        Dim ParamDeclListStr As String
         Dim ItemName As String
         Dim EveName As String = ControlName & eve.Name
         Dim ParamDeclList() As String
         Dim s As String
-        Dim TStr As String
+        Dim RaiseEventLine As String
 
         ParamList = (From Prm In p Select Prm.Name).ToArray
         ParamListStr = " ( " & String.Join(" , ", ParamList) & " )"
         ParamDeclList = (From Prm In p Select Prm.Name & " As " & Prm.ParameterType.ToString).ToArray
-        ParamListCall = " ( " & String.Join(" , ", ParamDeclList) & " )"
-        ItemName = String.Format("{0}{1}{2}", ControlName, eve.Name, ParamListCall)
-        TStr = vbTab & "RaiseEvent " & EveName & ParamListStr
+        ParamDeclListStr = " ( " & String.Join(" , ", ParamDeclList) & " )"
+        ItemName = String.Format("{0}{1}{2}", ControlName, eve.Name, ParamDeclListStr)
+        RaiseEventLine = vbTab & "RaiseEvent " & EveName & ParamListStr
 
         s = "Public Event " & ItemName & vbNewLine
         ' Handles needs ControlName declared WithEvents in the wrapping class. For "btn" and Click
         ' this gives the event btnClick and the handler m_btnClick, which re-raises it with the
         ' same arguments.
-        s &= String.Format("Private Sub m_{0} Handles {1}.{2}{4}{3}{4}End Sub{4}", ItemName, ControlName, eve.Name, TStr, vbNewLine)
+        s &= String.Format("Private Sub m_{0} Handles {1}.{2}{4}{3}{4}End Sub{4}", ItemName, ControlName, eve.Name, RaiseEventLine, vbNewLine)
         Return s
 
     End Function
