@@ -151,7 +151,6 @@ Public Class frm_Main
 
         Else
             ' Neither option is checked: the list and Tag stay as they are.
-            SelectedEventsPropertiesNamesList = Enumerable.Repeat(Of String)("", 1) 'Empty String collection
             Return
         End If
         ' there are Events or Properties
