@@ -139,12 +139,12 @@ Public Class frm_Main
         Dim SelectedEventsPropertiesNamesList As IEnumerable(Of String)
         If (Rad_GenEvents.Checked = True) Then
             ' Jumps past the update, so the list and its Tag keep the type that was loaded before.
-            If Class_.GetEvents.Count = 0 Then GoTo NoEventsFound
+            If Class_.GetEvents.Count = 0 Then GoTo NoEventsPropertiesFound
             lbl_EventsPropertiesNames_lbl.Text = "Events of type '" & Class_.Name & "'"
             SelectedEventsPropertiesNamesList = From Ev In Class_.GetEvents Select Ev.Name
 
         ElseIf (Rad_GenProperties.Checked = True) Then
-            If Class_.GetProperties.Count = 0 Then GoTo NoEventsFound
+            If Class_.GetProperties.Count = 0 Then GoTo NoEventsPropertiesFound
             lbl_EventsPropertiesNames_lbl.Text = "Propertys of type '" & Class_.Name & "'"
             SelectedEventsPropertiesNamesList = From Prop In Class_.GetProperties Select Prop.Name
 
@@ -158,7 +158,7 @@ Public Class frm_Main
         chkLst_EventsNames.Items.Clear()
         chkLst_EventsNames.Items.AddRange(SelectedEventsPropertiesNamesList.ToArray)
         Return
-NoEventsFound:
+NoEventsPropertiesFound:
         lbl_EventsPropertiesNames_lbl.Text = "Seems like the type you selected doesn't have Events/Properties."
 
     End Sub
